@@ -1,0 +1,3 @@
+Public Class HP
+
+End Class
