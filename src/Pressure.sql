@@ -1,0 +1,1 @@
+CREATE TABLE pressure (Date TEXT, Systolic REAL, Diastolic REAL, Pulse REAL);

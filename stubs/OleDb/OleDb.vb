@@ -1,0 +1,89 @@
+' Stand-in for System.Data.OleDb with the Jet provider, which can't be had off Windows: only the
+' members that main.vb calls. The SQL runs as given on SQLite (Mono.Data.Sqlite), in the file that
+' the connection string's Data Source names; the "?" values are bound by position.
+Imports Mono.Data.Sqlite
+
+Namespace OleDb
+
+    Public Class OleDbConnection
+
+        Friend ReadOnly Connection As SqliteConnection
+
+        Public Sub New(ByVal connectionString As String)
+            ' SQLite takes the Data Source and passes over the Provider key.
+            Connection = New SqliteConnection(connectionString)
+        End Sub
+
+        Public Sub Open()
+            Connection.Open()
+        End Sub
+
+    End Class
+
+    Public Class OleDbCommand
+
+        Private ReadOnly Command As SqliteCommand
+
+        Public Sub New(ByVal sql As String, ByVal connection As OleDbConnection)
+            Command = New SqliteCommand(sql, connection.Connection)
+        End Sub
+
+        Public ReadOnly Property Parameters() As OleDbParameterCollection
+            Get
+                Return New OleDbParameterCollection(Command)
+            End Get
+        End Property
+
+        Public Function ExecuteNonQuery() As Integer
+            Return Command.ExecuteNonQuery()
+        End Function
+
+        Public Function ExecuteReader() As OleDbDataReader
+            ' The rows are read at once, so no statement stays open on the file.
+            Dim table As New DataTable
+            Using reader As SqliteDataReader = Command.ExecuteReader()
+                table.Load(reader)
+            End Using
+            Return New OleDbDataReader(table)
+        End Function
+
+    End Class
+
+    Public Class OleDbParameterCollection
+
+        Private ReadOnly Command As SqliteCommand
+
+        Friend Sub New(ByVal command As SqliteCommand)
+            Me.Command = command
+        End Sub
+
+        ' OLE DB ignores the name; an unnamed SQLite parameter binds to the next "?".
+        Public Sub AddWithValue(ByVal name As String, ByVal value As Object)
+            Command.Parameters.Add(New SqliteParameter With {.Value = value})
+        End Sub
+
+    End Class
+
+    Public Class OleDbDataReader
+
+        Private ReadOnly Table As DataTable
+        Private Row As Integer = -1
+
+        Friend Sub New(ByVal table As DataTable)
+            Me.Table = table
+        End Sub
+
+        Public Function Read() As Boolean
+            Row += 1
+            Return Row < Table.Rows.Count
+        End Function
+
+        Default Public ReadOnly Property Item(ByVal name As String) As Object
+            Get
+                Return Table.Rows(Row)(name)
+            End Get
+        End Property
+
+    End Class
+
+End Namespace
