@@ -44,6 +44,7 @@ Public Class main
         cmd.Parameters.AddWithValue("?", tbPulse.Text)
         Dim ret As Integer
         ret = cmd.ExecuteNonQuery
+        cn.Close()
 
     End Sub
 
@@ -205,12 +206,14 @@ Public Class main
                 strDocument = strDocument & ndate & " ****   Systolic -- " & Average & "  --  Diastolic  -- " & Averaged & "  --  Pulse  -- " & Averagep & vbCrLf
 
             End While
+            r.Close()
             If ndate >= Sdate Then
                 flag = False
             Else
                 ndate = ndate.AddDays(1)
             End If
         End While
+        cn.Close()
 
 
         strDocument = strDocument & vbCrLf & "Average Between ----   " & Edate & " and " & Sdate & " is -- "
@@ -277,12 +280,14 @@ a:
 
 
             End While
+            r.Close()
             If ndate >= Sdate Then
                 flag = False
             Else
                 ndate = ndate.AddDays(1)
             End If
         End While
+        cn.Close()
         ' An empty range shows text instead of the NaN that 0 / 0 would give.
         If total = 0 Then
 

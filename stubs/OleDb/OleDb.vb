@@ -8,6 +8,8 @@ Namespace OleDb
     Public Class OleDbConnection
 
         Friend ReadOnly Connection As SqliteConnection
+        ' As with OLE DB, a connection serves one open reader at a time.
+        Friend OpenReader As OleDbDataReader
 
         Public Sub New(ByVal connectionString As String)
             ' SQLite takes the Data Source and passes over the Provider key.
@@ -18,14 +20,20 @@ Namespace OleDb
             Connection.Open()
         End Sub
 
+        Public Sub Close()
+            Connection.Close()
+        End Sub
+
     End Class
 
     Public Class OleDbCommand
 
         Private ReadOnly Command As SqliteCommand
+        Private ReadOnly Connection As OleDbConnection
 
         Public Sub New(ByVal sql As String, ByVal connection As OleDbConnection)
             Command = New SqliteCommand(sql, connection.Connection)
+            Me.Connection = connection
         End Sub
 
         Public ReadOnly Property Parameters() As OleDbParameterCollection
@@ -39,12 +47,16 @@ Namespace OleDb
         End Function
 
         Public Function ExecuteReader() As OleDbDataReader
+            If Connection.OpenReader IsNot Nothing Then
+                Throw New InvalidOperationException("A reader is still open on this connection: close it first.")
+            End If
             ' The rows are read at once, so no statement stays open on the file.
             Dim table As New DataTable
             Using reader As SqliteDataReader = Command.ExecuteReader()
                 table.Load(reader)
             End Using
-            Return New OleDbDataReader(table)
+            Connection.OpenReader = New OleDbDataReader(table, Connection)
+            Return Connection.OpenReader
         End Function
 
     End Class
@@ -67,10 +79,16 @@ Namespace OleDb
     Public Class OleDbDataReader
 
         Private ReadOnly Table As DataTable
+        Private ReadOnly Connection As OleDbConnection
         Private Row As Integer = -1
 
-        Friend Sub New(ByVal table As DataTable)
+        Friend Sub New(ByVal table As DataTable, ByVal connection As OleDbConnection)
             Me.Table = table
+            Me.Connection = connection
+        End Sub
+
+        Public Sub Close()
+            Connection.OpenReader = Nothing
         End Sub
 
         Public Function Read() As Boolean
