@@ -117,9 +117,8 @@ Public Class main
             e.PageSettings.Landscape = False
         End If
 
-        ' With a fractional result the loop rounds up. For example, 900 / 15.5 = 58.06 lets 59
-        ' lines through.
-        linesPerPage = e.MarginBounds.Height / pf.GetHeight(e.Graphics)
+        ' Only whole lines fit. For example, 900 / 15.5 = 58.06 gives 58 lines.
+        linesPerPage = Floor(e.MarginBounds.Height / pf.GetHeight(e.Graphics))
         While count < linesPerPage
             line = file.ReadLine()
             If line Is Nothing Then
@@ -129,8 +128,8 @@ Public Class main
             e.Graphics.DrawString(line, pf, Brushes.Black, leftMargin, yPos, New StringFormat())
             count += 1
         End While
-        ' More pages are requested whenever the page filled before ReadLine returned Nothing.
-        If line IsNot Nothing Then
+        ' More pages are requested only while lines are left to read.
+        If file.Peek() <> -1 Then
             e.HasMorePages = True
         Else
             e.HasMorePages = False
@@ -219,10 +218,12 @@ Public Class main
         strDocument = strDocument & vbCrLf & "Average Between ----   " & Edate & " and " & Sdate & " is -- "
 
         ' Dividing Doubles by zero gives NaN rather than an error, so an empty range is reported
-        ' as text here. Jumping to the label also leaves the average boxes holding their previous
-        ' values.
+        ' as text here and in the average boxes.
         If total = 0 Then
             strDocument = strDocument & "No Readings"
+            tbASystolic.Text = "No Readings"
+            tbADiastolic.Text = "No Readings"
+            tbAPulse.Text = "No Readings"
             GoTo a
         End If
 
