@@ -169,12 +169,12 @@ Public Class main
         Dim totalp1 As Double = 0
         Dim flag As Boolean = True
         Dim Sdate, Edate, ndate As System.DateTime
-        ' Edate takes the left (start) calendar and Sdate the right (end) one. If the end day is
-        ' before the start day, the loop below runs once and reads only the start day.
-        Edate = mcBP.SelectionRange.Start
-        Sdate = mcBPE.SelectionRange.Start
+        ' If the end day is before the start day, the loop below runs once and reads only the
+        ' start day.
+        Sdate = mcBP.SelectionRange.Start
+        Edate = mcBPE.SelectionRange.Start
 
-        ndate = Edate
+        ndate = Sdate
 
         Dim cn As New OleDb.OleDbConnection(strCS)
         cn.Open()
@@ -206,7 +206,7 @@ Public Class main
 
             End While
             r.Close()
-            If ndate >= Sdate Then
+            If ndate >= Edate Then
                 flag = False
             Else
                 ndate = ndate.AddDays(1)
@@ -215,7 +215,7 @@ Public Class main
         cn.Close()
 
 
-        strDocument = strDocument & vbCrLf & "Average Between ----   " & Edate & " and " & Sdate & " is -- "
+        strDocument = strDocument & vbCrLf & "Average Between ----   " & Sdate & " and " & Edate & " is -- "
 
         ' Dividing Doubles by zero gives NaN rather than an error, so an empty range is reported
         ' as text here and in the average boxes.
@@ -251,10 +251,10 @@ a:
         Dim totalp1 As Double = 0
         Dim flag As Boolean = True
         Dim Sdate, Edate, ndate As System.DateTime
-        Edate = mcBP.SelectionRange.Start
-        Sdate = mcBPE.SelectionRange.Start
+        Sdate = mcBP.SelectionRange.Start
+        Edate = mcBPE.SelectionRange.Start
 
-        ndate = Edate
+        ndate = Sdate
 
         Dim cn As New OleDb.OleDbConnection(strCS)
 
@@ -282,7 +282,7 @@ a:
 
             End While
             r.Close()
-            If ndate >= Sdate Then
+            If ndate >= Edate Then
                 flag = False
             Else
                 ndate = ndate.AddDays(1)
