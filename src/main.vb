@@ -161,9 +161,9 @@ Public Class main
         Dim total As Double = 0
         Dim totald As Double = 0
         Dim totalp As Double = 0
-        Dim Average As Double = 0
-        Dim Averaged As Double = 0
-        Dim Averagep As Double = 0
+        Dim systolic As Double = 0
+        Dim diastolic As Double = 0
+        Dim pulse As Double = 0
         Dim totals As Double = 0
         Dim totald1 As Double = 0
         Dim totalp1 As Double = 0
@@ -191,18 +191,18 @@ Public Class main
                 ' All three counters rise together, so they are always equal and any one of them
                 ' is the reading count.
                 total += 1
-                Average = r("Systolic")
-                totals = totals + Average
+                systolic = r("Systolic")
+                totals = totals + systolic
 
                 totald += 1
-                Averaged = r("Diastolic")
-                totald1 = totald1 + Averaged
+                diastolic = r("Diastolic")
+                totald1 = totald1 + diastolic
 
                 totalp += 1
-                Averagep = r("Pulse")
-                totalp1 = totalp1 + Averagep
+                pulse = r("Pulse")
+                totalp1 = totalp1 + pulse
 
-                strDocument = strDocument & ndate & " ****   Systolic -- " & Average & "  --  Diastolic  -- " & Averaged & "  --  Pulse  -- " & Averagep & vbCrLf
+                strDocument = strDocument & ndate & " ****   Systolic -- " & systolic & "  --  Diastolic  -- " & diastolic & "  --  Pulse  -- " & pulse & vbCrLf
 
             End While
             r.Close()
@@ -243,9 +243,9 @@ a:
         Dim total As Double = 0
         Dim totald As Double = 0
         Dim totalp As Double = 0
-        Dim Average As Double = 0
-        Dim Averaged As Double = 0
-        Dim Averagep As Double = 0
+        Dim systolic As Double = 0
+        Dim diastolic As Double = 0
+        Dim pulse As Double = 0
         Dim totals As Double = 0
         Dim totald1 As Double = 0
         Dim totalp1 As Double = 0
@@ -268,16 +268,16 @@ a:
             Dim r As OleDb.OleDbDataReader = cmd.ExecuteReader
             While r.Read
                 total += 1
-                Average = r("Systolic")
-                totals = totals + Average
+                systolic = r("Systolic")
+                totals = totals + systolic
 
                 totald += 1
-                Averaged = r("Diastolic")
-                totald1 = totald1 + Averaged
+                diastolic = r("Diastolic")
+                totald1 = totald1 + diastolic
 
                 totalp += 1
-                Averagep = r("Pulse")
-                totalp1 = totalp1 + Averagep
+                pulse = r("Pulse")
+                totalp1 = totalp1 + pulse
 
 
             End While
