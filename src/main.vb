@@ -33,8 +33,8 @@ Public Class main
         'VALUES -- ONE COMMAND TEXT
         Dim cn As New OleDb.OleDbConnection(strCS)
         cn.Open()
-        Dim connstring As String = "INSERT INTO pressure VALUES (?, ?, ?, ?)"
-        Dim cmd As New OleDb.OleDbCommand(connstring, cn)
+        Dim strSQL As String = "INSERT INTO pressure VALUES (?, ?, ?, ?)"
+        Dim cmd As New OleDb.OleDbCommand(strSQL, cn)
         ' The INSERT has no column list, so these four values must stay in the table's column
         ' order: date, systolic, diastolic, pulse. OLE DB binds "?" by position and ignores the
         ' names.
@@ -181,8 +181,8 @@ Public Class main
 
         While flag = True
 
-            Dim S As String = "SELECT * FROM pressure WHERE Date = ?"
-            Dim cmd As New OleDb.OleDbCommand(S, cn)
+            Dim strSQL As String = "SELECT * FROM pressure WHERE Date = ?"
+            Dim cmd As New OleDb.OleDbCommand(strSQL, cn)
             ' This is the same CStr formatting used on insert, so lookups match stored rows only
             ' under the same date format.
             cmd.Parameters.AddWithValue("?", CStr(ndate))
@@ -262,8 +262,8 @@ a:
 
         While flag = True
 
-            Dim S As String = "SELECT * FROM pressure WHERE Date = ?"
-            Dim cmd As New OleDb.OleDbCommand(S, cn)
+            Dim strSQL As String = "SELECT * FROM pressure WHERE Date = ?"
+            Dim cmd As New OleDb.OleDbCommand(strSQL, cn)
             cmd.Parameters.AddWithValue("?", CStr(ndate))
             Dim r As OleDb.OleDbDataReader = cmd.ExecuteReader
             While r.Read
