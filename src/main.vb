@@ -42,8 +42,7 @@ Public Class main
         cmd.Parameters.AddWithValue("?", tbSystolic.Text)
         cmd.Parameters.AddWithValue("?", tbDiastolic.Text)
         cmd.Parameters.AddWithValue("?", tbPulse.Text)
-        Dim ret As Integer
-        ret = cmd.ExecuteNonQuery
+        cmd.ExecuteNonQuery()
         cn.Close()
 
     End Sub
@@ -56,8 +55,7 @@ Public Class main
         ' shared file reader across pages.
         Dim fs As New FileStream("Print.txt", FileMode.Create, FileAccess.Write)
         Dim sw As New StreamWriter(fs)
-        Dim strLine As String = strDocument
-        sw.Write(strLine)
+        sw.Write(strDocument)
         sw.Close()
 
 
@@ -147,7 +145,6 @@ Public Class main
 
     Private Sub beginprint(ByVal sender As Object, ByVal e As PrintEventArgs)
         'Load font before page printing 
-        Dim setup As PageSettings = pd.DefaultPageSettings
         ' pageprint needs this font for its line height, so it must exist before the first
         ' PrintPage.
         pf = New Font("Times New Roman", 10)
